@@ -1,0 +1,139 @@
+Option Strict Off
+Option Explicit On
+
+Public Class staffCus
+
+    Public Sub New()
+        MyBase.New()
+
+        'This call is required by the Windows Form Designer.
+        InitializeComponent()
+
+        'Add any initialization after the InitializeComponent() call
+
+    End Sub
+
+    '**************************************************************************
+    'PURPOSE	: Staff can update member's information by clicking on the cell 
+    '          and change the information directly
+    '          After changing, click save button to save the record into database
+    '          AddMember form will be shown when user click Add new customer buttons
+    '          The result will be showed on the result textbox
+    'SAMPLE	: staffCus_Load(sender, e)
+    '**************************************************************************
+    Dim connStr As String = "Provider = Microsoft.Jet.OLEDB.4.0;Data Source = MOVIE.MDB"
+
+    ''' <summary>
+    ''' The caption is the mode flag: Save writes changes and switches to Load, and Load reloads and
+    ''' switches back. Any other caption does nothing.
+    ''' </summary>
+    Private Sub btnSave_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnSave.Click
+        'Do the update
+        If btnSave.Text = "Save" Then
+            Dim dt As New DataTable
+            Dim da As OleDb.OleDbDataAdapter
+            Dim cb As OleDb.OleDbCommandBuilder
+            Dim iCnt As Integer
+
+            da = New OleDb.OleDbDataAdapter("SELECT * FROM Member ORDER BY MemberID ASC", connStr)
+            ' Builds the insert, update and delete commands from the SELECT; without it Update
+            ' cannot write changed rows.
+            cb = New OleDb.OleDbCommandBuilder(da)
+
+            dt = dgCustomer.DataSource
+            ' Writes every added, changed or deleted row; the returned count picks the message
+            ' below.
+            iCnt = da.Update(dt)
+            da.Dispose()
+            If iCnt = 1 Then
+                txtResult.Text = iCnt & " member's detail was changed"
+                btnSave.Text = "Load"
+            ElseIf iCnt > 1 Then
+                txtResult.Text = iCnt & " members's detail were changed"
+                btnSave.Text = "Load"
+            Else
+                txtResult.Text = "No changes made."
+            End If
+            ' Clearing empties the grid until Load is pressed; the add button returns so another
+            ' member can be added.
+            dt.Clear()
+            btnSave.Text = "Load"
+            btnaddRow.Visible = True
+
+            'Loading
+        ElseIf btnSave.Text = "Load" Then
+            UpdateDataGrid("SELECT * FROM Member ORDER BY MemberID ASC")
+            btnSave.Text = "Save"
+            txtResult.Clear()
+        End If
+    End Sub
+
+    Private Sub staffCus_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        UpdateDataGrid("SELECT * FROM Member ORDER BY MemberID ASC")
+    End Sub
+
+    '**************************************************************************
+    'PURPOSE	: This is a procedure for updating data table with given SQL statement
+    '          such as ORDER BY Member ID is ascending, 
+    '
+    '           Firstly. initialize a data table and OleDbDataAdapter object.
+    '           OleDbDataAdapter fill data into data table using Fill method
+    '           After filling successfully, OleDbDataAdapter will be disposed.
+    '           Then data table will be assign to data source of data grid
+    '           
+    '           If data table is empty. A message box with "No movie" message will be shown
+    'SAMPLE	: UpdateDataGrid(sqlStr As String)
+    ' sqlStr	: SQL statement
+    '**************************************************************************
+    Public Sub UpdateDataGrid(ByVal sqlStr As String)
+        Dim dt As New DataTable
+        Dim da As OleDb.OleDbDataAdapter
+
+
+        da = New OleDb.OleDbDataAdapter(sqlStr, connStr)
+        da.Fill(dt)
+
+        da.Dispose()
+        ' On an empty result the grid keeps its previous table.
+        If dt.Rows.Count = 0 Then
+            MsgBox("No movie")
+            Exit Sub
+        End If
+
+        dgCustomer.DataSource = dt
+    End Sub
+
+    '**************************************************************************
+    'PURPOSE	: A button that allow staff to add new member. After clicks, AddMember form will be shown
+    '          Member id will be auto increase by rows. Staff cannot add new member at the same time.
+    '          If the staff wants to add a new member, the previous must be saved.
+    'SAMPLE	: btnaddRow_Click(sender, e)
+    '**************************************************************************
+    Private Sub btnaddRow_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnaddRow.Click
+        Dim f As New AddMember
+        Dim dt As New DataTable
+        dt = dgCustomer.DataSource
+        Dim dr As DataRow = dt.NewRow
+
+        f.ShowDialog()
+
+        ' The new MemberID is the row count before the add, so 20 rows give 20; it is unique only
+        ' while existing IDs run from 0 without gaps.
+        dr(0) = dt.Rows.Count
+        dr(1) = f.txtName.Text
+        ' An empty phone is stored as 0; text that is not a number makes CDbl throw.
+        If f.txtPhone.Text <> "" Then
+            dr(2) = CDbl(f.txtPhone.Text)
+        Else
+            dr(2) = 0
+        End If
+        dr(3) = False
+        dr(4) = 0
+
+        dt.Rows.Add(dr)
+
+        ' Hidden until Save, so only one member is added per save.
+        btnaddRow.Visible = False
+    End Sub
+
+End Class
