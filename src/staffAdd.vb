@@ -48,7 +48,7 @@ Public Class staffAdd
 
         ' Hiding Add allows one new film per save; Load shows the button again.
         btnAdd.Visible = False
-        lbAdd.Items.Add("Code : " & dt.Rows.Count & " added")
+        lbAdd.Items.Add("Code : " & dr(0) & " added")
     End Sub
 
     Private Sub btnSave_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnSave.Click
