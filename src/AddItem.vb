@@ -7,9 +7,9 @@ Public Class AddItem
         InitializeComponent()
     End Sub
 
-    ' staffAdd reads the text boxes once the dialog is closed.
+    ' staffAdd reads the text boxes only when the dialog closes with OK.
     Private Sub btnOK_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnOK.Click
-        Me.Close()
+        Me.DialogResult = DialogResult.OK
     End Sub
 
 End Class

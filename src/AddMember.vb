@@ -7,9 +7,9 @@ Public Class AddMember
         InitializeComponent()
     End Sub
 
-    ' staffCus reads the text boxes once the dialog is closed.
+    ' staffCus reads the text boxes only when the dialog closes with OK.
     Private Sub btnOK_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnOK.Click
-        Me.Close()
+        Me.DialogResult = DialogResult.OK
     End Sub
 
 End Class

@@ -31,11 +31,13 @@ Public Class staffAdd
         dt = dgAdd.DataSource
         Dim dr As DataRow = dt.NewRow
 
-        f.ShowDialog()
+        ' Closing the dialog without OK adds nothing.
+        If f.ShowDialog() <> DialogResult.OK Then Exit Sub
 
-        ' The new Code is one more than the last row's Code, which is the highest because the grid
-        ' is loaded ordered by Code; a last Code of 41 gives 42.
-        dr(0) = dt.Rows(dt.Rows.Count - 1).Item("Code") + 1
+        ' The new Code is one more than the highest Code among the rows not deleted; a highest Code
+        ' of 41 gives 42, and an empty table gives 1.
+        Dim lastCode As Object = dt.Compute("MAX(Code)", "")
+        dr(0) = If(IsDBNull(lastCode), 0, lastCode) + 1
         dr(1) = f.txtfilmName.Text
         dr(2) = f.txtDirecter.Text
         dr(3) = f.txtCountry.Text
@@ -106,11 +108,11 @@ Public Class staffAdd
         da.Fill(dt)
 
         da.Dispose()
+        dgAdd.DataSource = dt
         If dt.Rows.Count = 0 Then
             MsgBox("No movie")
             Exit Sub
         End If
-        dgAdd.DataSource = dt
     End Sub
 
     Private Sub staffAdd_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load

@@ -54,16 +54,17 @@ Public Class staffCus
             Else
                 txtResult.Text = "No changes made."
             End If
-            ' Clearing empties the grid until Load is pressed; the add button returns so another
-            ' member can be added.
+            ' Clearing empties the grid until Load is pressed, and the add button waits for Load too:
+            ' a member added to the cleared grid would be dropped by Load.
             dt.Clear()
             btnSave.Text = "Load"
-            btnaddRow.Visible = True
+            btnaddRow.Visible = False
 
             'Loading
         ElseIf btnSave.Text = "Load" Then
             UpdateDataGrid("SELECT * FROM Member ORDER BY MemberID ASC")
             btnSave.Text = "Save"
+            btnaddRow.Visible = True
             txtResult.Clear()
         End If
     End Sub
@@ -94,13 +95,12 @@ Public Class staffCus
         da.Fill(dt)
 
         da.Dispose()
-        ' On an empty result the grid keeps its previous table.
+        ' An empty result is shown too, so that the first member can be added to it.
+        dgCustomer.DataSource = dt
         If dt.Rows.Count = 0 Then
             MsgBox("No movie")
             Exit Sub
         End If
-
-        dgCustomer.DataSource = dt
     End Sub
 
     '**************************************************************************
@@ -115,15 +115,20 @@ Public Class staffCus
         dt = dgCustomer.DataSource
         Dim dr As DataRow = dt.NewRow
 
-        f.ShowDialog()
+        ' Closing the dialog without OK adds nothing.
+        If f.ShowDialog() <> DialogResult.OK Then Exit Sub
 
-        ' The new MemberID is the row count before the add, so 20 rows give 20; it is unique only
-        ' while existing IDs run from 0 without gaps.
-        dr(0) = dt.Rows.Count
+        ' The new MemberID is one more than the highest MemberID among the rows not deleted, so it
+        ' stays unique after a member is deleted; with no members it is 0.
+        Dim lastID As Object = dt.Compute("MAX(MemberID)", "")
+        dr(0) = If(IsDBNull(lastID), 0, lastID + 1)
         dr(1) = f.txtName.Text
-        ' An empty phone is stored as 0; text that is not a number makes CDbl throw.
-        If f.txtPhone.Text <> "" Then
+        ' An empty phone is stored as 0; text that is not a number is refused and adds nothing.
+        If IsNumeric(f.txtPhone.Text) Then
             dr(2) = CDbl(f.txtPhone.Text)
+        ElseIf f.txtPhone.Text <> "" Then
+            MsgBox("Please Enter the phone no.")
+            Exit Sub
         Else
             dr(2) = 0
         End If

@@ -84,11 +84,10 @@ Public Class staffDel
         With da
             .Fill(dt)
             .Dispose()
-            ' With no rows the grid keeps its previous source.
+            ' An empty result is shown too, so that Del and Save have a table to work on.
+            Me.dgDel.DataSource = dt
             If dt.Rows.Count = 0 Then
                 MsgBox("No movie")
-            Else
-                Me.dgDel.DataSource = dt
             End If
         End With
     End Sub

@@ -26,11 +26,11 @@ Public Class ScreenTests
         Return dt
     End Function
 
-    ' Fills in and closes the dialog that the screen's next ShowDialog opens.
+    ' Fills in and closes the dialog (or, with Form, the message box) that opens next.
     Private Shared Sub Answer(Of T As Form)(ByVal fill As Action(Of T))
         Dim timer As New Timer With {.Interval = 100}
         AddHandler timer.Tick, Sub()
-                                   Dim dialog As T = Application.OpenForms.OfType(Of T)().FirstOrDefault()
+                                   Dim dialog As T = Application.OpenForms.OfType(Of T)().FirstOrDefault(Function(f) f.Modal)
                                    If dialog IsNot Nothing Then
                                        timer.Stop()
                                        fill(dialog)
@@ -62,6 +62,53 @@ Public Class ScreenTests
             screen.btnSave.PerformClick()
             Dim grid As DataTable = screen.dgAdd.DataSource
             Assert.Equal("Ran", grid.Rows(grid.Rows.Count - 1)("FilmName"))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub AddMovieToAnEmptyTableSavesCodeOne()
+        Query("DELETE FROM movie")
+        Using screen As New staffAdd
+            Answer(Of Form)(Sub(box) box.Close())
+            screen.Show()
+            Answer(Of AddItem)(Sub(d)
+                                   d.txtfilmName.Text = "Ran"
+                                   d.btnOK.PerformClick()
+                               End Sub)
+            screen.btnAdd.PerformClick()
+            screen.btnSave.PerformClick()
+
+            Assert.Equal("Ran", Query("SELECT FilmName FROM movie WHERE Code = 1").Rows(0)(0))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub AddMovieAfterTheLastRowIsDeletedInTheGrid()
+        Using screen As New staffAdd
+            screen.Show()
+            Dim grid As DataTable = screen.dgAdd.DataSource
+            grid.Rows(grid.Rows.Count - 1).Delete()
+            Answer(Of AddItem)(Sub(d)
+                                   d.txtfilmName.Text = "Ran"
+                                   d.btnOK.PerformClick()
+                               End Sub)
+            screen.btnAdd.PerformClick()
+            screen.btnSave.PerformClick()
+
+            Assert.Equal({"Code : 4 added", "2 films's detail were changed"}, screen.lbAdd.Items.Cast(Of String)())
+            Assert.Equal("Ran", Query("SELECT FilmName FROM movie WHERE Code = 4").Rows(0)(0))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub AddMovieDialogClosedWithoutOKAddsNothing()
+        Using screen As New staffAdd
+            screen.Show()
+            Answer(Of AddItem)(Sub(d) d.Close())
+            screen.btnAdd.PerformClick()
+            screen.btnSave.PerformClick()
+
+            Assert.Equal({"No changes made."}, screen.lbAdd.Items.Cast(Of String)())
         End Using
     End Sub
 
@@ -109,7 +156,9 @@ Public Class ScreenTests
 
     <Fact>
     Public Sub AddMemberWithNoPhoneStoresZero()
-        Dim count As Integer = Query("SELECT * FROM Member").Rows.Count
+        ' A deleted member leaves a gap, so the new MemberID is not the row count.
+        Query("DELETE FROM Member WHERE MemberID = 1")
+        Dim id As Long = Query("SELECT MAX(MemberID) FROM Member").Rows(0)(0) + 1
         Using screen As New staffCus
             screen.Show()
             Answer(Of AddMember)(Sub(d)
@@ -120,9 +169,30 @@ Public Class ScreenTests
             screen.btnSave.PerformClick()
 
             Assert.Equal("1 member's detail was changed", screen.txtResult.Text)
-            Dim member As DataRow = Query("SELECT * FROM Member WHERE MemberID = " & count).Rows(0)
+            Dim member As DataRow = Query("SELECT * FROM Member WHERE MemberID = " & id).Rows(0)
             Assert.Equal("Tom Ho", member("Name"))
             Assert.Equal(0.0, member("Phone"))
+            ' The grid is empty until Load, so adding waits for it.
+            Assert.False(screen.btnaddRow.Visible)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub AddMemberClosedWithoutOKOrWithALetteredPhoneAddsNothing()
+        Using screen As New staffCus
+            screen.Show()
+            Answer(Of AddMember)(Sub(d) d.Close())
+            screen.btnaddRow.PerformClick()
+            Answer(Of AddMember)(Sub(d)
+                                     d.txtName.Text = "Tom Ho"
+                                     d.txtPhone.Text = "9123-4567"
+                                     Answer(Of Form)(Sub(box) box.Close())
+                                     d.btnOK.PerformClick()
+                                 End Sub)
+            screen.btnaddRow.PerformClick()
+            screen.btnSave.PerformClick()
+
+            Assert.Equal("No changes made.", screen.txtResult.Text)
         End Using
     End Sub
 
