@@ -92,7 +92,7 @@ Public Class staffDel
         End With
     End Sub
 
-    Private Sub staffAddDel_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub staffDel_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Call UpdateDataGrid("SELECT * FROM movie ORDER BY Code ASC")
     End Sub
 
