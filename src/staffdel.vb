@@ -20,7 +20,7 @@ Public Class staffDel
 
 
     Private Sub btnDel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnDel.Click
-        Dim temp As Integer
+        Dim code As Integer
         Dim dt As New DataTable
         Dim da As New OleDbDataAdapter("SELECT * FROM movie", connStr)
         da.Fill(dt)
@@ -28,14 +28,14 @@ Public Class staffDel
         dt = dgDel.DataSource
 
         If IsNumeric(txtDel.Text) Then
-            temp = CInt(txtDel.Text)
+            code = CInt(txtDel.Text)
             Dim i As Integer
             For i = 0 To dt.Rows.Count - 1
-                If dt.Rows.Item(i)("code") = temp Then
+                If dt.Rows.Item(i)("code") = code Then
                     ' Delete only marks the row, so the index loop stays valid and Save can send
                     ' the deletion.
                     dt.Rows.Item(i).Delete()
-                    lbDel.Items.Add("Code " & temp & " film was deleted")
+                    lbDel.Items.Add("Code " & code & " film was deleted")
                     GroupBox1.Visible = False
                 End If
             Next
