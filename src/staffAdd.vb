@@ -27,8 +27,7 @@ Public Class staffAdd
     ''' </summary>
     Private Sub btnAdd_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnAdd.Click
         Dim f As New AddItem
-        Dim dt As New DataTable
-        dt = dgAdd.DataSource
+        Dim dt As DataTable = dgAdd.DataSource
         Dim dr As DataRow = dt.NewRow
 
         ' Closing the dialog without OK adds nothing.
@@ -57,7 +56,7 @@ Public Class staffAdd
         ' The button caption is the mode flag: Save writes the grid, and any other caption reloads
         ' it.
         If btnSave.Text = "Save" Then
-            Dim dt As New DataTable
+            Dim dt As DataTable
             Dim da As OleDb.OleDbDataAdapter
             Dim cb As OleDb.OleDbCommandBuilder
             Dim iCnt As Integer

@@ -30,7 +30,7 @@ Public Class staffCus
     Private Sub btnSave_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnSave.Click
         'Do the update
         If btnSave.Text = "Save" Then
-            Dim dt As New DataTable
+            Dim dt As DataTable
             Dim da As OleDb.OleDbDataAdapter
             Dim cb As OleDb.OleDbCommandBuilder
             Dim iCnt As Integer
@@ -111,8 +111,7 @@ Public Class staffCus
     '**************************************************************************
     Private Sub btnaddRow_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnaddRow.Click
         Dim f As New AddMember
-        Dim dt As New DataTable
-        dt = dgCustomer.DataSource
+        Dim dt As DataTable = dgCustomer.DataSource
         Dim dr As DataRow = dt.NewRow
 
         ' Closing the dialog without OK adds nothing.

@@ -21,11 +21,7 @@ Public Class staffDel
 
     Private Sub btnDel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnDel.Click
         Dim code As Integer
-        Dim dt As New DataTable
-        Dim da As New OleDbDataAdapter("SELECT * FROM movie", connStr)
-        da.Fill(dt)
-
-        dt = dgDel.DataSource
+        Dim dt As DataTable = dgDel.DataSource
 
         If IsNumeric(txtDel.Text) Then
             code = CInt(txtDel.Text)
@@ -48,7 +44,7 @@ Public Class staffDel
     Private Sub btnSave_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSave.Click
         ' The button caption holds the state: Save writes changes, Load refetches the list.
         If btnSave.Text = "Save" Then
-            Dim dt As New DataTable
+            Dim dt As DataTable
             Dim da As New OleDbDataAdapter("SELECT * FROM movie", connStr)
             ' The builder generates the DELETE and UPDATE commands from the SELECT, which needs a
             ' primary key or unique column in movie.
