@@ -110,7 +110,6 @@ Public Class staffAdd
         dgAdd.DataSource = dt
         If dt.Rows.Count = 0 Then
             MsgBox("No movie")
-            Exit Sub
         End If
     End Sub
 

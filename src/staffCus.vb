@@ -99,7 +99,6 @@ Public Class staffCus
         dgCustomer.DataSource = dt
         If dt.Rows.Count = 0 Then
             MsgBox("No movie")
-            Exit Sub
         End If
     End Sub
 
